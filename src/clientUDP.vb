@@ -8,7 +8,7 @@ Public Class clientUDP
     ''' acknowledgement.
     ''' </summary>
     Public Function send(ByVal iHost As String, ByVal iPort As Integer, ByVal iData As Byte()) As Boolean
-        Dim c As New UdpClient
+        Dim c As UdpClient = Nothing
         Try
             ' Construct the data.
             c = New UdpClient
