@@ -4,11 +4,13 @@ Public Class frmMain
 
     Private Sub butSend_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles butSend.Click
         Dim myData As Byte()
+        Dim myPort As Integer
         ' ASCII gives one byte per character and turns non-ASCII characters into '?', so
         ' "café" sends 4 bytes.
         myData = System.Text.Encoding.ASCII.GetBytes(txtData.Text)
 
-        If cCUPClient.send(txtIPAddress.Text, CInt(txtPort.Text), myData) = True Then
+        ' A port that isn't a whole number reports "Message not sent!" like any other failure.
+        If Integer.TryParse(txtPort.Text, myPort) AndAlso cCUPClient.send(txtIPAddress.Text, myPort, myData) = True Then
             MessageBox.Show("Message sent!")
         Else
             MessageBox.Show("Message not sent!")
