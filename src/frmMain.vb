@@ -1,6 +1,6 @@
 Public Class frmMain
 
-    Private cCUPClient As New clientUDP
+    Private cUDPClient As New clientUDP
 
     Private Sub butSend_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles butSend.Click
         Dim myData As Byte()
@@ -10,7 +10,7 @@ Public Class frmMain
         myData = System.Text.Encoding.ASCII.GetBytes(txtData.Text)
 
         ' A port that isn't a whole number reports "Message not sent!" like any other failure.
-        If Integer.TryParse(txtPort.Text, myPort) AndAlso cCUPClient.send(txtIPAddress.Text, myPort, myData) = True Then
+        If Integer.TryParse(txtPort.Text, myPort) AndAlso cUDPClient.send(txtIPAddress.Text, myPort, myData) = True Then
             MessageBox.Show("Message sent!")
         Else
             MessageBox.Show("Message not sent!")
